@@ -15,10 +15,8 @@ Public Class Form1Tests
         Return form.Controls.Find(name, True)(0)
     End Function
 
-    Private Shared Function Summary(seed As Integer) As String
-        Using form As New Form1()
-            Return GetType(Form1).GetMethod("summary", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {seed})
-        End Using
+    Private Shared Function Summary(form As Form1, seed As Integer) As String
+        Return GetType(Form1).GetMethod("summary", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {seed})
     End Function
 
     <Fact>
@@ -82,23 +80,27 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SummaryArticleAgreesWithTheWordAfterIt()
-        For seed = 0 To 199
-            Dim words = Summary(seed).Split(" "c)
-            Assert.Equal(If("aeiou".Contains(words(1)(0)), "An", "A"), words(0))
-        Next
+        Using form As New Form1()
+            For seed = 0 To 199
+                Dim words = Summary(form, seed).Split(" "c)
+                Assert.Equal(If("aeiou".Contains(words(1)(0)), "An", "A"), words(0))
+            Next
+        End Using
     End Sub
 
     <Fact>
     Public Sub SummaryNeverRepeatsASectionKind()
         Dim kinds = {"^(Likes|Is a sucker for|Loves|Enjoys) ", "^(Dislikes|Is annoyed by|Hates|Avoids) ", "^Favourite sin is ",
                      "^One of their hobbies is ", "^[A-Z][a-z]+ and (not )?very [a-z]+$", "^An? .* (them|life|possessions|things)$"}
-        For seed = 0 To 199
-            Dim sections = Summary(seed).Split({". "}, StringSplitOptions.None)
-            Dim found = sections.Skip(1).Take(sections.Length - 2) _
-                .Select(Function(s) Array.FindIndex(kinds, Function(k) Regex.IsMatch(s, k))).ToList()
-            Assert.DoesNotContain(-1, found)
-            Assert.Equal(found.Count, found.Distinct().Count())
-        Next
+        Using form As New Form1()
+            For seed = 0 To 199
+                Dim sections = Summary(form, seed).Split({". "}, StringSplitOptions.None)
+                Dim found = sections.Skip(1).Take(sections.Length - 2) _
+                    .Select(Function(s) Array.FindIndex(kinds, Function(k) Regex.IsMatch(s, k))).ToList()
+                Assert.DoesNotContain(-1, found)
+                Assert.Equal(found.Count, found.Distinct().Count())
+            Next
+        End Using
     End Sub
 
     <Fact>
