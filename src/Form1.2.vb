@@ -130,7 +130,7 @@ Partial Public Class Form1
         Dim prepend() As String = {"is important to them", _
                             "recently played a role in their life", _
                             "is one of their most treasured possessions", _
-                            " is significant to them", _
+                            "is significant to them", _
                             "has a special meaning for them", _
                             "is one of their favourite things"}
 

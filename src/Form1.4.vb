@@ -13,10 +13,10 @@ Partial Public Class Form1
     ''' </summary>
     Function splic(ByRef stuff() As String, min As Integer, max As Integer, seed As Int32) As String
         Dim notrem = New Random(seed)
-        Dim num = notrem.Next(min, max + 1)
+        ' The subtraction makes the loop yield between min and max items, so stuff needs that many
+        ' non-empty entries or the retry loop never ends.
+        Dim num = notrem.Next(min, max + 1) - 1
         Dim thing = ""
-        ' Runs num + 1 times, so stuff needs that many non-empty entries or the retry loop never
-        ' ends.
         For i = 0 To num
             Dim nume = notrem.Next(0, stuff.Length)
             While stuff(nume) = ""

@@ -107,7 +107,7 @@ Public Class Form1Tests
     Public Sub SplicJoinsDistinctPicksAsAListAndBlanksThem()
         Using form As New Form1()
             Dim stuff = {"a", "b", "c", "d", "e", "f"}
-            Dim joined As String = form.splic(stuff, 2, 2, 7)
+            Dim joined As String = form.splic(stuff, 3, 3, 7)
             Assert.Matches("^[a-f], [a-f] and [a-f]$", joined)
             Dim picks = joined.Split({", ", " and "}, StringSplitOptions.None)
             Assert.Equal(3, picks.Distinct().Count())
