@@ -15,7 +15,7 @@ Partial Public Class Form1
 
         Dim temp As String
         ' Some entries repeat ("sly" and "pious" appear twice), which doubles their odds.
-        Dim junk1() As String = { _
+        Dim attributes() As String = { _
                             "brave", "strong", "intelligent", "compassionate", _
                             "sly", "famous", "infamous", "paranoid", _
                             "crazy", "cowardly", "drunken", "flirtatious", _
@@ -39,7 +39,7 @@ Partial Public Class Form1
                             "lustful", "egotistical", "righteous", "manipulative", _
                             "restless", "evil", "malicious", "scheming", _
                             "terrible", "vicious", "cruel", "disreputable"}
-        Dim junk2() As String = { _
+        Dim jobs() As String = { _
                             "druid", "thief", "moneylender", "bard", _
                             "sorceror", "witch", "wizard", "hunter", _
                             "singer", "general", "bandit", "knight", _
@@ -62,8 +62,8 @@ Partial Public Class Form1
                             "ranger"}
         ' The If chain below matches these strings literally. Renaming one without changing its
         ' test silently drops that section.
-        Dim [like]() As String = {"likes", "dislikes", "hobby", "sin", "stat", "obj"}
-        ' An upper bound of 5 gives six slots, one per entry of [like]. Both arrays must grow
+        Dim sections() As String = {"likes", "dislikes", "hobby", "sin", "stat", "obj"}
+        ' An upper bound of 5 gives six slots, one per entry of sections. Both arrays must grow
         ' together.
         Dim flag(5) As Boolean
         Dim stat() As String = { _
@@ -99,7 +99,7 @@ Partial Public Class Form1
                             "eavesdropping", "fighting", "brawling", "dueling"}
         ' Several objects repeat ("a key", "a ring", "a goblet" and others), so those come up more
         ' often.
-        Dim them() As String = { _
+        Dim objects() As String = { _
                             "a chalice", "a cup", "a goblet", "a key", _
                             "a needle and thread", "a throne", "a chariot", "a ring", _
                             "a bell", "a compass", "a hammer", "a bag of coins", _
@@ -127,7 +127,7 @@ Partial Public Class Form1
                             "a whistle", "an heirloom", "a gem", "a veil", _
                             "a cauldron", "a rune", "an idol", "a golem", _
                             "a trident", "a banner", "a quill", "a lantern"}
-        Dim prepend() As String = {"is important to them", _
+        Dim objectPhrases() As String = {"is important to them", _
                             "recently played a role in their life", _
                             "is one of their most treasured possessions", _
                             "is significant to them", _
@@ -136,11 +136,11 @@ Partial Public Class Form1
 
         Dim job, attribute As String
         ' The job is always drawn first, so the trait coin is the second draw in the sequence.
-        job = junk2(rand.Next(0, junk2.Length))
+        job = jobs(rand.Next(0, jobs.Length))
         summary = summary & "A"
         ' Half of all summaries get a trait before the job.
         If rand.Next(0, 2) = 1 Then
-            attribute = junk1(rand.Next(0, junk1.Length))
+            attribute = attributes(rand.Next(0, attributes.Length))
             ' The article agrees with the first letter of whichever word follows it: the trait if
             ' present, otherwise the job. Only lowercase vowels are checked, and every entry
             ' starts lowercase. Entries must be non-empty, or Chars(0) throws.
@@ -155,15 +155,15 @@ Partial Public Class Form1
         ' writes 1, 2 or 3 sections.
         b = rand.Next(0, 2) + rand.Next(0, 2)
         For i = 0 To b
-            a = rand.Next(0, [like].Length)
+            a = rand.Next(0, sections.Length)
             ' Redraws until an unused section turns up. At most 3 of the 6 sections are ever
-            ' taken, so this loop always ends. If the loop ran more times than [like] has entries,
-            ' it would never end.
+            ' taken, so this loop always ends. If the loop ran more times than sections has
+            ' entries, it would never end.
             Do While flag(a) = True
-                a = rand.Next(0, [like].Length)
+                a = rand.Next(0, sections.Length)
             Loop
             flag(a) = True
-            temp = [like](a)
+            temp = sections(a)
             If temp = "likes" Then
                 ' Next(0, 4) returns 0 to 3, one value per case. There is no Case Else, so a wider
                 ' range would leave the verb out.
@@ -214,8 +214,8 @@ Partial Public Class Form1
                 Loop While rand1 = rand2
                 summary = summary & "very " & stat(rand2) & ". "
             ElseIf temp = "obj" Then
-                summary = summary & ucfirst(them(rand.Next(0, them.Length))) & " " & _
-                    prepend(rand.Next(0, prepend.Length)) & ". "
+                summary = summary & ucfirst(objects(rand.Next(0, objects.Length))) & " " & _
+                    objectPhrases(rand.Next(0, objectPhrases.Length)) & ". "
             End If
 
 
@@ -380,44 +380,44 @@ Partial Public Class Form1
         morphemesPostfix(58) = "ndr"
         ' This table is drawn for every gender, not only 0. Entry 36 must stay "" because 36 is
         ' used as the skip index.
-        Dim morphemesPrefixFeminine(36) As String
-        morphemesPrefixFeminine(0) = "an"
-        morphemesPrefixFeminine(1) = "ar"
-        morphemesPrefixFeminine(2) = "er"
-        morphemesPrefixFeminine(3) = "in"
-        morphemesPrefixFeminine(4) = "ax"
-        morphemesPrefixFeminine(5) = "el"
-        morphemesPrefixFeminine(6) = "el"
-        morphemesPrefixFeminine(7) = "il"
-        morphemesPrefixFeminine(8) = "in"
-        morphemesPrefixFeminine(9) = "er"
-        morphemesPrefixFeminine(10) = "ar"
-        morphemesPrefixFeminine(11) = "an"
-        morphemesPrefixFeminine(12) = "el"
-        morphemesPrefixFeminine(13) = "or"
-        morphemesPrefixFeminine(14) = "ur"
-        morphemesPrefixFeminine(15) = "ix"
-        morphemesPrefixFeminine(16) = "en"
-        morphemesPrefixFeminine(17) = "i"
-        morphemesPrefixFeminine(18) = "if"
-        morphemesPrefixFeminine(19) = "al"
-        morphemesPrefixFeminine(20) = "e"
-        morphemesPrefixFeminine(21) = "y"
-        morphemesPrefixFeminine(22) = "oe"
-        morphemesPrefixFeminine(23) = "av"
-        morphemesPrefixFeminine(24) = "ev"
-        morphemesPrefixFeminine(25) = "y"
-        morphemesPrefixFeminine(26) = "im"
-        morphemesPrefixFeminine(27) = "ol"
-        morphemesPrefixFeminine(28) = "ac"
-        morphemesPrefixFeminine(29) = "oc"
-        morphemesPrefixFeminine(30) = "ic"
-        morphemesPrefixFeminine(31) = "ael"
-        morphemesPrefixFeminine(32) = "ael"
-        morphemesPrefixFeminine(33) = "ak"
-        morphemesPrefixFeminine(34) = "ual"
-        morphemesPrefixFeminine(35) = "oal"
-        morphemesPrefixFeminine(36) = ""
+        Dim morphemesSuffix(36) As String
+        morphemesSuffix(0) = "an"
+        morphemesSuffix(1) = "ar"
+        morphemesSuffix(2) = "er"
+        morphemesSuffix(3) = "in"
+        morphemesSuffix(4) = "ax"
+        morphemesSuffix(5) = "el"
+        morphemesSuffix(6) = "el"
+        morphemesSuffix(7) = "il"
+        morphemesSuffix(8) = "in"
+        morphemesSuffix(9) = "er"
+        morphemesSuffix(10) = "ar"
+        morphemesSuffix(11) = "an"
+        morphemesSuffix(12) = "el"
+        morphemesSuffix(13) = "or"
+        morphemesSuffix(14) = "ur"
+        morphemesSuffix(15) = "ix"
+        morphemesSuffix(16) = "en"
+        morphemesSuffix(17) = "i"
+        morphemesSuffix(18) = "if"
+        morphemesSuffix(19) = "al"
+        morphemesSuffix(20) = "e"
+        morphemesSuffix(21) = "y"
+        morphemesSuffix(22) = "oe"
+        morphemesSuffix(23) = "av"
+        morphemesSuffix(24) = "ev"
+        morphemesSuffix(25) = "y"
+        morphemesSuffix(26) = "im"
+        morphemesSuffix(27) = "ol"
+        morphemesSuffix(28) = "ac"
+        morphemesSuffix(29) = "oc"
+        morphemesSuffix(30) = "ic"
+        morphemesSuffix(31) = "ael"
+        morphemesSuffix(32) = "ael"
+        morphemesSuffix(33) = "ak"
+        morphemesSuffix(34) = "ual"
+        morphemesSuffix(35) = "oal"
+        morphemesSuffix(36) = ""
         Dim morphemesPostfixFeminine(30) As String
         morphemesPostfixFeminine(0) = "ra"
         morphemesPostfixFeminine(1) = "a"
@@ -492,7 +492,7 @@ Partial Public Class Form1
         If rand.Next(0, 9) <> 1 Then MPst = rand.Next(0, morphemesPostfix.Length) Else MPst = 10
         ' Index 36 holds the empty entry, so half of all names get no second prefix. A drawn index
         ' can also land on that entry.
-        If rand.Next(0, 2) = 1 Then MPrst = rand.Next(0, morphemesPrefixFeminine.Length) Else MPrst = 36
+        If rand.Next(0, 2) = 1 Then MPrst = rand.Next(0, morphemesSuffix.Length) Else MPrst = 36
         Dim MPFst, MPMst As Integer
         ' One name in three gets a gender ending.
         If rand.Next(0, 3) = 1 Then
@@ -517,7 +517,7 @@ Partial Public Class Form1
         ' Worked example: MPre 2, MMid 0, MPst 0, MPrst 36, MPFst 7 and MPMst 30 give "K" + "a" +
         ' "r" + "" + "la" + "", which is "Karla".
         Return morphemesPrefix(MPre) & morphemesMiddle(MMid) & morphemesPostfix(MPst) & _
-            morphemesPrefixFeminine(MPrst) & morphemesPostfixFeminine(MPFst) & _
+            morphemesSuffix(MPrst) & morphemesPostfixFeminine(MPFst) & _
             morphemesPostfixMasculine(MPMst)
     End Function
 
