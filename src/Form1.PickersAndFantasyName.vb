@@ -12,55 +12,55 @@ Partial Public Class Form1
     ''' the same seed gives the same text.
     ''' </summary>
     Function splic(ByRef stuff() As String, min As Integer, max As Integer, seed As Int32) As String
-        Dim notrem = New Random(seed)
+        Dim rand = New Random(seed)
         ' The subtraction makes the loop yield between min and max items, so stuff needs that many
         ' non-empty entries or the retry loop never ends.
-        Dim num = notrem.Next(min, max + 1) - 1
-        Dim thing = ""
+        Dim num = rand.Next(min, max + 1) - 1
+        Dim joined = ""
         For i = 0 To num
-            Dim nume = notrem.Next(0, stuff.Length)
-            While stuff(nume) = ""
-                nume = notrem.Next(0, stuff.Length)
+            Dim pick = rand.Next(0, stuff.Length)
+            While stuff(pick) = ""
+                pick = rand.Next(0, stuff.Length)
             End While
 
-            thing = thing + stuff(nume)
-            stuff(nume) = ""
+            joined = joined + stuff(pick)
+            stuff(pick) = ""
             ' Three items give "A, B and C"; the last gets no separator.
             If i < num - 1 Then
-                thing = thing + ", "
+                joined = joined + ", "
             ElseIf i < num Then
-                thing = thing + " and "
+                joined = joined + " and "
             End If
         Next
-        Return thing
+        Return joined
     End Function
     Function doublesplic(ByRef stuff() As String, adj() As String, adjchance As Integer, min As Integer, max As Integer, seed As Int32) As String
-        Dim notrem = New Random(seed)
+        Dim rand = New Random(seed)
         ' The subtraction makes the loop yield between min and max items.
-        Dim num = notrem.Next(min, max + 1) - 1
-        Dim thing = ""
+        Dim num = rand.Next(min, max + 1) - 1
+        Dim joined = ""
         For i = 0 To num
             ' Adjective odds are one in adjchance; adjchance of 1 or less never adds one.
             ' Adjectives are not blanked, so they can repeat.
-            If notrem.Next(0, adjchance) = 1 Then thing = thing + adj(notrem.Next(0, adj.Length)) + " "
-            Dim nume = notrem.Next(0, stuff.Length)
-            While stuff(nume) = ""
-                nume = notrem.Next(0, stuff.Length)
+            If rand.Next(0, adjchance) = 1 Then joined = joined + adj(rand.Next(0, adj.Length)) + " "
+            Dim pick = rand.Next(0, stuff.Length)
+            While stuff(pick) = ""
+                pick = rand.Next(0, stuff.Length)
             End While
 
-            thing = thing + stuff(nume)
-            stuff(nume) = ""
+            joined = joined + stuff(pick)
+            stuff(pick) = ""
             If i < num - 1 Then
-                thing = thing + ", "
+                joined = joined + ", "
             ElseIf i < num Then
-                thing = thing + " and "
+                joined = joined + " and "
             End If
         Next
-        Return thing
+        Return joined
     End Function
     Function gen(ByVal stuff() As String, ByVal seed As Int32) As String
-        Dim notrem = New Random(seed)
-        Return stuff(notrem.Next(0, stuff.Length))
+        Dim rand = New Random(seed)
+        Return stuff(rand.Next(0, stuff.Length))
     End Function
 
     ''' <summary>
@@ -69,47 +69,47 @@ Partial Public Class Form1
     ''' </summary>
     Function genFantasyName(gender As Integer, seed As Int32)
         Dim r As New System.Random(seed)
-        Dim stuff() As String = {"D", "R", "K", "T", "N", "B", "L", "S", "J", "C", "Z", "Ch", "Tr", "Dr", "Th", "F", "M", "P", "G", "V", "Fr", "Fl", "Kr", "Cr", "Sh", "Ar", "Al", "El", "Er", "En", "X", "Ad", "An", "Or", "Ael", "Is", "Il", "In", "Aer", "Id", "D", "R", "K", "T", "N", "M", "L", "Sc", "J", "C"}
+        Dim prefixes() As String = {"D", "R", "K", "T", "N", "B", "L", "S", "J", "C", "Z", "Ch", "Tr", "Dr", "Th", "F", "M", "P", "G", "V", "Fr", "Fl", "Kr", "Cr", "Sh", "Ar", "Al", "El", "Er", "En", "X", "Ad", "An", "Or", "Ael", "Is", "Il", "In", "Aer", "Id", "D", "R", "K", "T", "N", "M", "L", "Sc", "J", "C"}
         Dim vowels() As String = {"a", "e", "i", "o", "u", "y", "ae", "a", "ou", "ea", "a", "e", "i", "o", "ai", "ae", "a", "oa", "ea"}
-        Dim mconso() As String = {"r", "l", "k", "n", "m", "t", "v", "z", "d", "ll", "mn", "tr", "kl", "ch", "sh", "th", "rr", "nd", "s", "ss", "x", "ck", "r", "sk", "t", "nd", "kr", "l", "z", "r", "nc", "k", "n", "m", "t", "v", "z", "d", "ph", "r", "l", "k", "n", "m", "t", "v", "z", "d", "ll", "ss", "n", "s", "ly", "yl", "yr", "ry", "nn", "ns", "ndr"}
-        Dim mend1 = {"an", "ar", "er", "in", "ax", "el", "el", "il", "in", "er", "ar", "an", "el", "or", "ur", "ix", "en", "i", "if", "al", "e", "y", "oe", "av", "ev", "y", "im", "ol", "ac", "oc", "ic", "ael", "ael", "ak", "ual", "oal", ""}
-        Dim mend2 = {"ra", "a", "an", "n", "en", "ri", "li", "la", "a", "ea", "es", "as", "ai", "er", "ah", "in", "u", "us", "ai", "on", "i", "ath", "eth", "ah", "a", "ae", "ra", "a", "an", "n", ""}
-        Dim fend2 = {"om", "o", "ro", "n", "on", "ri", "li", "lo", "o", "us", "es", "us", "ai", "er", "oh", "ao", "u", "us", "ai", "on", "i", "ath", "eth", "o", "or", "os", "n", "o", "us", "um", ""}
+        Dim consonants() As String = {"r", "l", "k", "n", "m", "t", "v", "z", "d", "ll", "mn", "tr", "kl", "ch", "sh", "th", "rr", "nd", "s", "ss", "x", "ck", "r", "sk", "t", "nd", "kr", "l", "z", "r", "nc", "k", "n", "m", "t", "v", "z", "d", "ph", "r", "l", "k", "n", "m", "t", "v", "z", "d", "ll", "ss", "n", "s", "ly", "yl", "yr", "ry", "nn", "ns", "ndr"}
+        Dim suffixes = {"an", "ar", "er", "in", "ax", "el", "el", "il", "in", "er", "ar", "an", "el", "or", "ur", "ix", "en", "i", "if", "al", "e", "y", "oe", "av", "ev", "y", "im", "ol", "ac", "oc", "ic", "ael", "ael", "ak", "ual", "oal", ""}
+        Dim feminineEnds = {"ra", "a", "an", "n", "en", "ri", "li", "la", "a", "ea", "es", "as", "ai", "er", "ah", "in", "u", "us", "ai", "on", "i", "ath", "eth", "ah", "a", "ae", "ra", "a", "an", "n", ""}
+        Dim masculineEnds = {"om", "o", "ro", "n", "on", "ri", "li", "lo", "o", "us", "es", "us", "ai", "er", "oh", "ao", "u", "us", "ai", "on", "i", "ath", "eth", "o", "or", "os", "n", "o", "us", "um", ""}
         If gender = 2 Then gender = r.Next(0, 2)
 
-        Dim result = r.Next(0, stuff.Length)
-        Dim result2 = r.Next(0, vowels.Length)
-        Dim result3 As Integer
+        Dim prefix = r.Next(0, prefixes.Length)
+        Dim vowel = r.Next(0, vowels.Length)
+        Dim consonant As Integer
         If Not r.Next(0, 9) = 1 Then
-            result3 = r.Next(0, mconso.Length)
+            consonant = r.Next(0, consonants.Length)
         Else
-            result3 = 10
+            consonant = 10
         End If
-        Dim result4 As Integer
+        Dim suffix As Integer
         If r.Next(0, 2) = 1 Then
-            result4 = r.Next(0, mend1.Length)
+            suffix = r.Next(0, suffixes.Length)
         Else
-            ' The last entry is empty, so half the names get no mend1 ending.
-            result4 = mend1.Length - 1
+            ' The last entry is empty, so half the names get no suffix.
+            suffix = suffixes.Length - 1
         End If
-        Dim result5 As Integer
-        Dim reason As Integer
+        Dim feminineEnd As Integer
+        Dim masculineEnd As Integer
         If r.Next(0, 3) = 1 Then
             ' Genders other than 0 or 1 leave both indexes at 0 here.
             Select Case gender
                 Case 0
-                    result5 = r.Next(0, mend2.Length)
-                    reason = fend2.Length - 1
+                    feminineEnd = r.Next(0, feminineEnds.Length)
+                    masculineEnd = masculineEnds.Length - 1
                 Case 1
-                    reason = r.Next(0, fend2.Length)
-                    result5 = mend2.Length - 1
+                    masculineEnd = r.Next(0, masculineEnds.Length)
+                    feminineEnd = feminineEnds.Length - 1
             End Select
         Else
-            result5 = mend2.Length - 1
-            ' Relies on mend2 and fend2 having equal length, so this also points at fend2's empty
-            ' last entry.
-            reason = mend2.Length - 1
+            feminineEnd = feminineEnds.Length - 1
+            ' Relies on feminineEnds and masculineEnds having equal length, so this also points at
+            ' the empty last entry of masculineEnds.
+            masculineEnd = feminineEnds.Length - 1
         End If
-        Return stuff(result) + vowels(result2) + mconso(result3) + mend1(result4) + mend2(result5) + fend2(reason)
+        Return prefixes(prefix) + vowels(vowel) + consonants(consonant) + suffixes(suffix) + feminineEnds(feminineEnd) + masculineEnds(masculineEnd)
     End Function
 End Class
