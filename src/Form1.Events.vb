@@ -50,7 +50,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        onLoad()
+        loadPortraits()
     End Sub
 
 End Class

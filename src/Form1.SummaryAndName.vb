@@ -224,7 +224,7 @@ Partial Public Class Form1
         ' Ends with CR LF twice, which leaves a blank line after the text.
         summary = summary & vbCrLf & vbCrLf
     End Function
-    Private Sub onLoad()
+    Private Sub loadPortraits()
         ' Asks for the "en" resource set, creating it if it is not loaded yet and falling back to
         ' parent cultures when "en" has none of its own.
         PortraitSet = My.Resources.ResourceManager.GetResourceSet(New Globalization.CultureInfo("en"), True, True)

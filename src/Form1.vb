@@ -233,12 +233,12 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub genChar()
         'Create new random
-        Dim RndNumber As New Random
+        Dim rand As New Random
         'Get a random portrait
-        Dim PortraitName As String = PortraitNames(RndNumber.Next(0, PortraitNames.Count))
+        Dim PortraitName As String = PortraitNames(rand.Next(0, PortraitNames.Count))
         'Create a new image using the selected portrait.
         Dim portraitImage As New Bitmap(CType(PortraitSet.GetObject(PortraitName), Image), 300, 400)
-        contentBox.Text = summary(RndNumber.Next())
+        contentBox.Text = summary(rand.Next())
         'Put it in the pictureBox
         imgBox.Image = portraitImage
     End Sub
