@@ -2,20 +2,15 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Disable Warning IDE1006 ' Naming Styles
-#Disable Warning IDE1006 ' Naming Styles
-
-#Disable Warning IDE1006 ' Naming Styles
     Private Sub bold(ByVal toBold As String)
 #Enable Warning IDE1006 ' Naming Styles
-        ' The bold font keeps the box's font family and size and changes only the style.
-        Dim tmpFont As New Font(contentBox.Font, FontStyle.Bold)
-
         ' Find returns -1 when the text is absent, so a missing word leaves formatting untouched;
         ' only the first occurrence is bolded.
         If (contentBox.Find(toBold) <> -1) Then
             contentBox.SelectionStart = contentBox.Find(toBold)
             contentBox.SelectionLength = toBold.Length
-            contentBox.SelectionFont = tmpFont
+            ' The bold font keeps the box's font family and size and changes only the style.
+            contentBox.SelectionFont = New Font(contentBox.Font, FontStyle.Bold)
         End If
     End Sub
 

@@ -225,7 +225,7 @@ Partial Public Class Form1
         Dim article As String = "a"
         ' Only the first character decides, and only lowercase vowels count, so the word should
         ' start in lowercase: "owl" gives "an owl". An empty string throws at Chars(0).
-        If "aeiou".Contains(CChar(str.Chars(0))) Then
+        If "aeiou".Contains(str.Chars(0)) Then
             article += "n"
         End If
 
